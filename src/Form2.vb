@@ -1,0 +1,13 @@
+Public Class Form2
+
+    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+' Copies the whole script to the clipboard, then clears the selection.
+TextBox1.SelectAll()
+TextBox1.Copy()
+TextBox1.DeselectAll()
+    End Sub
+
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+TextBox1.SelectAll()
+    End Sub
+End Class
