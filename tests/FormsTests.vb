@@ -19,10 +19,15 @@ Public Class FormsTests
 
     <Fact>
     Public Sub MainFormIsForm1WithTitleAndSortedVehicles()
-        Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
-        GetType(MyApplication).GetMethod("OnCreateMainForm", Hidden).Invoke(MyProject.Application, Nothing)
-        Dim mainForm = Assert.IsType(Of Form1)(GetType(MyApplication).GetProperty("MainForm", Hidden).GetValue(MyProject.Application))
-        mainForm.Show()
+        Dim shown As Form() = Nothing
+        OnNextTick(Sub()
+                       shown = Application.OpenForms.Cast(Of Form).Where(Function(open) open.Visible).ToArray()
+                       For Each open In shown
+                           open.Close()
+                       Next
+                   End Sub)
+        MyProject.Application.Run(New String() {})
+        Dim mainForm = Assert.IsType(Of Form1)(Assert.Single(shown))
         Assert.Equal("Cleo Spawner Maker", mainForm.Text)
         Dim vehicles = mainForm.ComboBox1.Items.Cast(Of String).ToArray()
         Assert.Contains("#ZR350", vehicles)
