@@ -34,10 +34,10 @@ Public Class Form1
     Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
 
-        ' Letters, Backspace, Space, Enter and Delete codes pass through; any other key is
-        ' swallowed by marking it handled.
-        If (e.KeyChar Like "[A-Z,a-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
-        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) OrElse (KeyAscii = CShort(Keys.Delete)) Then
+        ' Letters, Backspace, Space and Enter pass through (the Delete key raises no KeyPress);
+        ' any other key is swallowed by marking it handled.
+        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
+        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) Then
             KeyAscii = CShort(0)
         End If
         e.Handled = (KeyAscii <> CShort(0))
@@ -46,8 +46,8 @@ Public Class Form1
     Private Sub TextBox2_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
 
-        If (e.KeyChar Like "[A-Z,a-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
-        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) OrElse (KeyAscii = CShort(Keys.Delete)) Then
+        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
+        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) Then
             KeyAscii = CShort(0)
         End If
         e.Handled = (KeyAscii <> CShort(0))

@@ -100,14 +100,17 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub CheatAndMessageBoxesLetLettersPassAndSwallowDigits()
+    Public Sub CheatAndMessageBoxesLetLettersPassAndSwallowDigitsCommasAndPeriods()
         Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
         For Each box In {MyProject.Forms.Form1.TextBox1, MyProject.Forms.Form1.TextBox2}
-            Dim letter As New KeyPressEventArgs("g"c), digit As New KeyPressEventArgs("7"c)
+            Dim letter As New KeyPressEventArgs("g"c)
             onKeyPress.Invoke(box, {letter})
-            onKeyPress.Invoke(box, {digit})
             Assert.False(letter.Handled)
-            Assert.True(digit.Handled)
+            For Each other In "7,."
+                Dim swallowed As New KeyPressEventArgs(other)
+                onKeyPress.Invoke(box, {swallowed})
+                Assert.True(swallowed.Handled, "'" & other & "' passed")
+            Next
         Next
     End Sub
 End Class
