@@ -1,6 +1,6 @@
 Public Class Form2
 
-    Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem.Click
 ' Copies the whole script to the clipboard, then clears the selection.
 TextBox1.SelectAll()
 TextBox1.Copy()

@@ -91,7 +91,7 @@ Public Class FormsTests
         Dim copied As String = Nothing, selected As Integer = -1
         Clipboard.SetText("before")
         Generate("#BUS", "givebus", "Bus here", Sub()
-                                                     MyProject.Forms.Form2.SaveToolStripMenuItem.PerformClick()
+                                                     MyProject.Forms.Form2.CopyToolStripMenuItem.PerformClick()
                                                      copied = Clipboard.GetText()
                                                      selected = MyProject.Forms.Form2.TextBox1.SelectionLength
                                                  End Sub)
