@@ -36,20 +36,20 @@ Public Class Form1
 
         ' Letters, Backspace, Space and Enter pass through (the Delete key raises no KeyPress);
         ' any other key is swallowed by marking it handled.
-        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
-        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) Then
-            KeyAscii = CShort(0)
+        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = Keys.Back) _
+        OrElse (KeyAscii = Keys.Space) OrElse (KeyAscii = Keys.Enter) Then
+            KeyAscii = 0
         End If
-        e.Handled = (KeyAscii <> CShort(0))
+        e.Handled = (KeyAscii <> 0)
     End Sub
 
     Private Sub TextBox2_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
 
-        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = CShort(Keys.Back)) _
-        OrElse (KeyAscii = CShort(Keys.Space)) OrElse (KeyAscii = CShort(Keys.Enter)) Then
-            KeyAscii = CShort(0)
+        If (e.KeyChar Like "[A-Za-z]") OrElse (KeyAscii = Keys.Back) _
+        OrElse (KeyAscii = Keys.Space) OrElse (KeyAscii = Keys.Enter) Then
+            KeyAscii = 0
         End If
-        e.Handled = (KeyAscii <> CShort(0))
+        e.Handled = (KeyAscii <> 0)
     End Sub
 End Class
