@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' Any empty field stops generation with the same message.
         If TextBox1.Text = "" Then
             Call MsgBox("invalid", MsgBoxStyle.Critical, "caution")
